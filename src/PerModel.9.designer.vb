@@ -589,4 +589,7 @@ Partial Public Class PerModel
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub PERSONELRowChangeEventHandler(ByVal sender As Object, ByVal e As PERSONELRowChangeEvent)
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub PERYAKINLIKRowChangeEventHandler(ByVal sender As Object, ByVal e As PERYAKINLIKRowChangeEvent)
+    
 End Class

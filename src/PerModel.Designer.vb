@@ -251,7 +251,7 @@ Partial Public Class PerModel
         MyBase.Tables.Add(Me.tablePERYAKINLIK)
         Me.relationPERIZIN_PERSONEL = New Global.System.Data.DataRelation("PERIZIN_PERSONEL", New Global.System.Data.DataColumn() {Me.tablePERIZIN.PERIZINPERIDColumn}, New Global.System.Data.DataColumn() {Me.tablePERSONEL.PERIDColumn}, false)
         Me.Relations.Add(Me.relationPERIZIN_PERSONEL)
-        Me.relationPERYAKINLIK_PERSONEL = New Global.System.Data.DataRelation("PERYAKINLIK_PERSONEL", New Global.System.Data.DataColumn() {Me.tablePERYAKINLIK.PERYAKIDColumn}, New Global.System.Data.DataColumn() {Me.tablePERSONEL.PERIDColumn}, false)
+        Me.relationPERYAKINLIK_PERSONEL = New Global.System.Data.DataRelation("PERYAKINLIK_PERSONEL", New Global.System.Data.DataColumn() {Me.tablePERYAKINLIK.PERYAKPERIDColumn}, New Global.System.Data.DataColumn() {Me.tablePERSONEL.PERIDColumn}, false)
         Me.Relations.Add(Me.relationPERYAKINLIK_PERSONEL)
     End Sub
     
