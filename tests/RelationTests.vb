@@ -29,7 +29,7 @@ Public Class RelationTests
         AddLeave(ds, -2)
         AddRelative(ds, -2, "Can")
         Dim mehmet = ds.PERSONEL.FindByPERID(-2)
-        Assert.Equal(2, ds.PERIZIN(1).GetPERSONELRows().Length + ds.PERIZIN(0).GetPERSONELRows().Length)
+        Assert.All({ds.PERIZIN(0), ds.PERIZIN(1)}, Sub(leave) Assert.Same(mehmet, leave.GetPERSONELRows().Single()))
         Assert.Throws(Of DataException)(Function() mehmet.PERIZINRow)
         Assert.Throws(Of DataException)(Function() mehmet.PERYAKINLIKRow)
     End Sub

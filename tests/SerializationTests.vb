@@ -20,7 +20,7 @@ Public Class SerializationTests
     Public Sub XmlWrittenWithSchemaReadsBackTyped()
         Dim text As New StringWriter()
         Filled().WriteXml(text, Data.XmlWriteMode.WriteSchema)
-        Assert.StartsWith("<PerModel", text.ToString().Substring(text.ToString().IndexOf("<PerModel")))
+        Assert.Contains("<xs:schema id=""PerModel""", text.ToString())
         Dim back As New PerModel()
         back.ReadXml(New StringReader(text.ToString()))
         AssertTypedData(back)
