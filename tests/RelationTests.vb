@@ -1,6 +1,6 @@
 Imports System.Data
 
-''' <summary>J5 to J7: the two relations in both directions, and the typed row events.</summary>
+''' <summary>The two relations in both directions, and the typed row events.</summary>
 Public Class RelationTests
 
     <Fact>

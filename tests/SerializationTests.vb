@@ -4,7 +4,7 @@ Imports System.Runtime.Serialization
 Imports System.Xml.Schema
 Imports System.Xml.Serialization
 
-''' <summary>J8 to J11: XML save and load, XmlSerializer, clone and copy, and ISerializable.</summary>
+''' <summary>XML save and load, XmlSerializer, clone and copy, and ISerializable.</summary>
 Public Class SerializationTests
 
     ''' <summary>The typed members of a data set that came back from somewhere still read Filled()'s data.</summary>
@@ -44,18 +44,18 @@ Public Class SerializationTests
 
     <Fact>
     Public Sub SchemaProvidersAddTheSchemaOnce()
-        Dim set1 As New XmlSchemaSet()
-        Dim type = PerModel.GetTypedDataSetSchema(set1)
+        Dim schemaSet As New XmlSchemaSet()
+        Dim type = PerModel.GetTypedDataSetSchema(schemaSet)
         Assert.IsType(Of XmlSchemaAny)(CType(type.Particle, XmlSchemaSequence).Items(0))
-        PerModel.GetTypedDataSetSchema(set1)
-        PerModel.PERSONELDataTable.GetTypedTableSchema(set1)
-        PerModel.PERIZINDataTable.GetTypedTableSchema(set1)
-        Dim tableType = PerModel.PERYAKINLIKDataTable.GetTypedTableSchema(set1)
-        Assert.Equal(1, set1.Count)
-        Assert.True(set1.Contains("http://tempuri.org/DataSet2.xsd"))
+        PerModel.GetTypedDataSetSchema(schemaSet)
+        PerModel.PERSONELDataTable.GetTypedTableSchema(schemaSet)
+        PerModel.PERIZINDataTable.GetTypedTableSchema(schemaSet)
+        Dim tableType = PerModel.PERYAKINLIKDataTable.GetTypedTableSchema(schemaSet)
+        Assert.Equal(1, schemaSet.Count)
+        Assert.True(schemaSet.Contains("http://tempuri.org/DataSet2.xsd"))
         Assert.Equal("PERYAKINLIKDataTable", tableType.Attributes.Cast(Of XmlSchemaAttribute).Last().FixedValue)
-        set1.Compile()
-        Dim names = set1.GlobalElements.Names.Cast(Of Xml.XmlQualifiedName).Select(Function(n) n.Name)
+        schemaSet.Compile()
+        Dim names = schemaSet.GlobalElements.Names.Cast(Of Xml.XmlQualifiedName).Select(Function(n) n.Name)
         Assert.Contains("PerModel", names)
     End Sub
 

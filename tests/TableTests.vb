@@ -1,6 +1,6 @@
 Imports System.Data
 
-''' <summary>J1 to J4: a new PerModel, and the personnel, leave and relative tables as a caller fills and reads them.</summary>
+''' <summary>A new PerModel, and the personnel, leave and relative tables as a caller fills and reads them.</summary>
 Public Class TableTests
 
     <Fact>
